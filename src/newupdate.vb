@@ -1,0 +1,3 @@
+Public Class newupdate
+
+End Class

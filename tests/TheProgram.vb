@@ -41,7 +41,9 @@ Friend Module TheProgram
     ''' <summary>Runs a step on the program's thread, where My.Forms holds its windows.</summary>
     Public Sub OnUI(action As Action)
         Start()
-        mainWindow.Invoke(action)
+        Dim running = mainWindow.BeginInvoke(action)
+        If Not running.AsyncWaitHandle.WaitOne(60000) Then Throw New TimeoutException("the program did not answer")
+        mainWindow.EndInvoke(running)
     End Sub
 
     ''' <summary>Shows a window, so that its tiles are made, and hands it back.</summary>

@@ -28,7 +28,7 @@ Public Class StartTests
                      Forms.startscreen.Close()
                      MySettings.Default.StartMenu = choice
                      Using window = Shown(New Global.MobiText.MobiText())
-                         Assert.Equal(choice = "Menu", Application.OpenForms.OfType(Of startscreen)().Any())
+                         Assert.Equal(choice = "Menu", Application.OpenForms.OfType(Of startscreen)().Any(Function(f) f.Visible))
                      End Using
                  Next
              End Sub)

@@ -22,7 +22,6 @@ Friend Module TheProgram
     Private Sub Start()
         If mainWindow IsNot Nothing Then Return
         Directory.CreateDirectory(FakeBin)
-        FakeProgram("xdg-open")
         Environment.SetEnvironmentVariable("PATH", FakeBin & ":" & Environment.GetEnvironmentVariable("PATH"))
         Dim ui As New Thread(Sub() Call New MyApplication().Run(New String() {}))
         ui.IsBackground = True
@@ -76,7 +75,7 @@ Friend Module TheProgram
 
     ''' <summary>Clicks the control of a window whose text is given, as a user would.</summary>
     Public Sub Click(window As Control, text As String)
-        Dim target = Find(window, Function(c) c.Text = text)
+        Dim target = Find(window, Function(c) TypeOf c Is Button AndAlso c.Text = text)
         Assert.True(target IsNot Nothing, "no """ & text & """ in " & window.Text)
         DirectCast(target, Button).PerformClick()
     End Sub
@@ -105,7 +104,7 @@ Friend Module TheProgram
     ''' <summary>Closes the next message box with the button named, keeping what it said.</summary>
     Public Sub Answer(button As String)
         LastMessage = Nothing
-        WhenShown(Function(f) f.GetType().Name = "MessageBoxForm",
+        WhenShown(Function(f) f.GetType().Name = "MessageBoxForm" AndAlso Find(f, Function(c) c.Text = button) IsNot Nothing,
                   Sub(box)
                       LastMessage = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
                       Click(box, button)

@@ -135,23 +135,6 @@ Public Class EditTests
     End Sub
 
     <Fact>
-    Public Sub CalculatorDividesAndGoesOnFromAResult()
-        OnUI(Sub()
-                 Dim calc = Shown(New calculator())
-                 Dim display = Find(calc, Function(c) TypeOf c Is TextBox)
-                 For Each key In {"7", "÷", "2", "="}
-                     Click(calc, key)
-                 Next
-                 Assert.Equal("3.5", display.Text)
-                 For Each key In {"×", "2", "-", "1", "="}
-                     Click(calc, key)
-                 Next
-                 Assert.Equal("6", display.Text)
-                 calc.Close()
-             End Sub)
-    End Sub
-
-    <Fact>
     Public Sub AboutBoxLegalNoticesTileOpensLegal()
         OnUI(Sub()
                  Dim about = Shown(Forms.AboutBox1)

@@ -66,10 +66,11 @@ Namespace DevComponents.DotNetBar.Metro
                                            .FlatStyle = FlatStyle.Flat, .ForeColor = Color.White,
                                            .ImageAlign = ContentAlignment.TopLeft, .TextAlign = ContentAlignment.BottomLeft}
             If tile.TitleTextFont IsNot Nothing Then button.Font = tile.TitleTextFont
+            Dim named = Color.FromName(tile.TileColor.ToString())
             If Not tile.TileStyle.BackColor.IsEmpty Then
                 button.BackColor = tile.TileStyle.BackColor
-            ElseIf Color.FromName(tile.TileColor.ToString()).IsKnownColor Then
-                button.BackColor = Color.FromName(tile.TileColor.ToString())
+            ElseIf named.IsKnownColor Then
+                button.BackColor = named
             Else
                 button.BackColor = Color.SteelBlue
             End If

@@ -73,7 +73,7 @@ Public NotInheritable Class AboutBox1
                                     If My.Settings.Theme = "Red" Then
                                         Try
                                             StyleManager1.ManagerStyle = DevComponents.DotNetBar.eStyle.Office2010Black
-                                            StyleManager1.ManagerColorTint = System.Drawing.Color.Yellow
+                                            StyleManager1.ManagerColorTint = System.Drawing.Color.Red
                                         Catch ex As Exception
 
                                         End Try

@@ -11,7 +11,7 @@ Public Class StartOpen
 
             If dialog.ShowDialog() = DialogResult.OK Then
                 ' If no tab is selected, or its first control is not a RichTextBoxPrintCtrl, this
-                ' throws. The outer Catch then swallows it, so no tab is added and the dialog
+                ' throws. The outer Catch then shows the error, no tab is added and the dialog
                 ' stays open.
                 DirectCast(MobiText.TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl.RichTextBoxPrintCtrl).ZoomFactor = 1
                 Dim rtb As New RichTextBoxPrintCtrl.RichTextBoxPrintCtrl()
@@ -32,11 +32,11 @@ Public Class StartOpen
                 fielxt = fielxt.ToUpper
                 Select Case fielxt
 
-                    Case fielxt = ".txt"
+                    Case ".TXT"
                         rtb.LoadFile(dialog.FileName, RichTextBoxStreamType.PlainText)
-                    Case fielxt = ".BAT"
+                    Case ".BAT"
                         rtb.LoadFile(dialog.FileName, RichTextBoxStreamType.PlainText)
-                    Case fielxt = ".REG"
+                    Case ".REG"
                         rtb.LoadFile(dialog.FileName, RichTextBoxStreamType.PlainText)
                     Case Else
                         Try
@@ -56,12 +56,12 @@ Public Class StartOpen
                 rtb.Font = New Font("Times New Roman", 12, FontStyle.Regular)
                 rtb.EnableAutoDragDrop = True
                 rtb.ContextMenuStrip = MobiText.ContextMenuStrip1
-                ' Only reached when nothing above threw. Otherwise the error is swallowed and the
+                ' Only reached when nothing above threw. Otherwise the error is shown and the
                 ' dialog stays open.
                 Me.Close()
             End If
         Catch ex As Exception
-
+            MsgBox("Error! Cannot open file.", MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -87,7 +87,8 @@ Public Class StartOpen
                 [int] += 1
                 rtb.Dock = DockStyle.Fill
                 ' The stream is read as RTF whatever the extension, so an .mtxt file that is not
-                ' RTF makes this throw. The tab is then left empty and the dialog stays open.
+                ' RTF makes this throw. The tab is then left empty, the error is shown and the
+                ' dialog stays open.
                 rtb.LoadFile(dialog.FileName, RichTextBoxStreamType.RichText)
                 tabPage.Focus()
                 rtb.Focus()
@@ -95,7 +96,7 @@ Public Class StartOpen
                 Me.Close()
             End If
         Catch ex As Exception
-
+            MsgBox("Error! Cannot open file.", MsgBoxStyle.Critical)
         End Try
     End Sub
 

@@ -8,7 +8,8 @@ Public Class frForm
     ''' </summary>
     Private startAt As Integer = 0
     ''' <summary>
-    ''' Start and length of the most recent match, used by Replace when nothing is selected.
+    ''' Start and length of the most recent match, used by Replace when nothing is selected. A start
+    ''' of -1 means that match has been replaced already.
     ''' </summary>
     Private lastMatch As New textMatch
 
@@ -85,7 +86,7 @@ Public Class frForm
         ElseIf My.Settings.Theme = "Red" Then
             Try
                 StyleManager1.ManagerStyle = eStyle.Office2010Black
-                StyleManager1.ManagerColorTint = Color.Yellow
+                StyleManager1.ManagerColorTint = Color.Red
             Catch ex As Exception
 
             End Try
@@ -107,28 +108,35 @@ Public Class frForm
 
     ''' <summary>
     ''' Searches the active tab's document from startindex and selects the first match. The Find box
-    ''' text is used as a regex pattern, so characters such as . or * act as regex syntax. Returns
-    ''' False with no message when the Find box is blank or whitespace.
+    ''' text is used as a regex pattern, so characters such as . or * act as regex syntax; a pattern
+    ''' that is not valid, such as "(", shows the error and returns False. Returns False with no message
+    ''' when the Find box is blank or whitespace, or when startindex is past the end of the document.
     ''' </summary>
     Private Function findMatch(ByVal startindex As Integer, Optional ByVal displayMSG As Boolean = True) As Boolean
 
         Dim myregex As Regex
         If txtFind.Text.Trim <> String.Empty Then
-            If chkWholeWord.Checked And chkMatchCase.Checked = False Then
-                ' Wraps the pattern in word boundaries on both sides, for example "cat" becomes
-                ' "\bcat\b".
-                myregex = New Regex(String.Format("{0}{1}{0}", "\b", txtFind.Text), RegexOptions.IgnoreCase)
-            ElseIf chkWholeWord.Checked And chkMatchCase.Checked Then
-                myregex = New Regex(String.Format("{0}{1}{0}", "\b", txtFind.Text))
-            ElseIf chkWholeWord.Checked = False And chkMatchCase.Checked = False Then
-                myregex = New Regex(txtFind.Text, RegexOptions.IgnoreCase)
-            ElseIf chkWholeWord.Checked = False And chkMatchCase.Checked Then
-                myregex = New Regex(txtFind.Text)
-            End If
+            Try
+                If chkWholeWord.Checked And chkMatchCase.Checked = False Then
+                    ' Wraps the pattern in word boundaries on both sides, for example "cat" becomes
+                    ' "\bcat\b".
+                    myregex = New Regex(String.Format("{0}{1}{0}", "\b", txtFind.Text), RegexOptions.IgnoreCase)
+                ElseIf chkWholeWord.Checked And chkMatchCase.Checked Then
+                    myregex = New Regex(String.Format("{0}{1}{0}", "\b", txtFind.Text))
+                ElseIf chkWholeWord.Checked = False And chkMatchCase.Checked = False Then
+                    myregex = New Regex(txtFind.Text, RegexOptions.IgnoreCase)
+                ElseIf chkWholeWord.Checked = False And chkMatchCase.Checked Then
+                    myregex = New Regex(txtFind.Text)
+                End If
+            Catch ex As ArgumentException
+                MsgBox("Error! " & ex.Message, MsgBoxStyle.Critical)
+                Return False
+            End Try
 
             ' The document is the first control on the selected tab. Every Match call below uses
-            ' the same text and start, so each one gives the same match.
-            If myregex.Match(CType(MobiText.TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl.RichTextBoxPrintCtrl).Text, startindex).Success Then
+            ' the same text and start, so each one gives the same match. A start past the end, left
+            ' from a longer text, is a miss.
+            If startindex <= CType(MobiText.TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl.RichTextBoxPrintCtrl).Text.Length AndAlso myregex.Match(CType(MobiText.TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl.RichTextBoxPrintCtrl).Text, startindex).Success Then
                 CType(MobiText.TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl.RichTextBoxPrintCtrl).SelectionStart = myregex.Match(CType(MobiText.TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl.RichTextBoxPrintCtrl).Text, startindex).Index
                 CType(MobiText.TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl.RichTextBoxPrintCtrl).SelectionLength = myregex.Match(CType(MobiText.TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl.RichTextBoxPrintCtrl).Text, startindex).Length
                 lastMatch.startIndex = myregex.Match(CType(MobiText.TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl.RichTextBoxPrintCtrl).Text, startindex).Index
@@ -167,13 +175,16 @@ Public Class frForm
     Private Sub MetroTileItem4_Click(sender As System.Object, e As System.EventArgs) Handles MetroTileItem4.Click
         If CType(MobiText.TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl.RichTextBoxPrintCtrl).SelectedText <> "" Then
             CType(MobiText.TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl.RichTextBoxPrintCtrl).SelectedText = txtReplaceWith.Text
-        Else
-            ' With no selection, this reselects the span of the last match. lastMatch starts as 0
-            ' and 0, so before any find this inserts at position 0.
+        ElseIf lastMatch.startIndex >= 0 Then
+            ' With no selection, this reselects the span of the last match, unless that match was
+            ' already replaced. lastMatch starts as 0 and 0, so before any find this inserts at
+            ' position 0.
             CType(MobiText.TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl.RichTextBoxPrintCtrl).SelectionStart = lastMatch.startIndex
             CType(MobiText.TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl.RichTextBoxPrintCtrl).SelectionLength = lastMatch.length
             CType(MobiText.TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl.RichTextBoxPrintCtrl).SelectedText = txtReplaceWith.Text
         End If
+        ' The last match is used up: a second Replace must not overwrite what now stands there.
+        lastMatch.startIndex = -1
     End Sub
 
     Private Sub MetroTileItem1_Click(sender As System.Object, e As System.EventArgs) Handles MetroTileItem1.Click
@@ -184,8 +195,9 @@ Public Class frForm
         While findMatch(startAt, False)
             CType(MobiText.TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl.RichTextBoxPrintCtrl).SelectedText = txtReplaceWith.Text
             ' Resumes after the inserted text, not the original match, so the replacement is never
-            ' searched again. For example, a match at 10 replaced by "abc" resumes at 13.
-            startAt = lastMatch.startIndex + txtReplaceWith.Text.Length
+            ' searched again. For example, a match at 10 replaced by "abc" resumes at 13. After an
+            ' empty match it resumes one character further, so the same place is not matched again.
+            startAt = lastMatch.startIndex + txtReplaceWith.Text.Length + If(lastMatch.length = 0, 1, 0)
             num = num + 1
         End While
         If num > 0 Then
@@ -193,8 +205,9 @@ Public Class frForm
         Else
             MsgBox("Text not found.", MsgBoxStyle.Information)
         End If
-        ' Leaves the next Find Next starting at the beginning.
+        ' Leaves the next Find Next starting at the beginning, with no match left for Replace.
         startAt = 0
+        lastMatch.startIndex = -1
     End Sub
 
 End Class

@@ -201,9 +201,11 @@ Public Class startscreen
             Dim CurVer As String
             Dim LastVer As String
             Dim NewRequest As HttpWebRequest = WebRequest.Create("http://evlavio.example/Applications/MobiText/mobitext-ver.txt")
-            Dim NewResponse As HttpWebResponse = NewRequest.GetResponse
-            Dim reader As StreamReader = New StreamReader(NewResponse.GetResponseStream)
-            LastVer = reader.ReadToEnd
+            ' The response is closed on success and on a failed read, so its connection is freed.
+            Using NewResponse As HttpWebResponse = NewRequest.GetResponse
+                Dim reader As StreamReader = New StreamReader(NewResponse.GetResponseStream)
+                LastVer = reader.ReadToEnd
+            End Using
             CurVer = Application.ProductVersion
             If LastVer.Contains(CurVer) Then
                 MsgBox("You have the latest version.", MsgBoxStyle.Information)

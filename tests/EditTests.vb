@@ -20,6 +20,16 @@ Public Class EditTests
                      Click(finder, "Find Next")
                      Assert.Equal("Text not found.", LastMessage)
                      Assert.False(finder.MetroTileItem3.Enabled)
+                     ' Find Next after the text got shorter than where the last match ended.
+                     Click(finder, "Find")
+                     Editor().Text = "ca"
+                     Answer("OK")
+                     Click(finder, "Find Next")
+                     Assert.Equal("Text not found.", LastMessage)
+                     finder.txtFind.Text = "cat("
+                     Answer("OK")
+                     Click(finder, "Find")
+                     Assert.StartsWith("Error! ", LastMessage)
                  End Using
              End Sub)
     End Sub
@@ -32,17 +42,26 @@ Public Class EditTests
                  Using finder = Shown(New frForm())
                      finder.chkWholeWord.Checked = True
                      finder.txtFind.Text = "cat"
-                     finder.txtReplaceWith.Text = "dog"
+                     finder.txtReplaceWith.Text = "dogs"
                      Click(finder, "Find")
                      Click(finder, "Replace")
-                     Assert.Equal("dog concat cat", Editor().Text)
+                     ' A second Replace has no match left to replace.
+                     Click(finder, "Replace")
+                     Assert.Equal("dogs concat cat", Editor().Text)
                      Answer("OK")
                      Click(finder, "Replace All")
                      Assert.Equal("1 replacements were made.", LastMessage)
-                     Assert.Equal("dog concat dog", Editor().Text)
+                     Assert.Equal("dogs concat dogs", Editor().Text)
                      Answer("OK")
                      Click(finder, "Replace All")
                      Assert.Equal("Text not found.", LastMessage)
+                     ' A pattern that also matches nothing, replaced by nothing.
+                     finder.chkWholeWord.Checked = False
+                     finder.txtFind.Text = "s?"
+                     finder.txtReplaceWith.Text = ""
+                     Answer("OK")
+                     Click(finder, "Replace All")
+                     Assert.Equal("dog concat dog", Editor().Text)
                  End Using
              End Sub)
     End Sub

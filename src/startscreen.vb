@@ -3,7 +3,7 @@ Imports System.IO
 Public Class startscreen
 
     Private Sub MetroTileItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MetroTileItem3.Click
-        Dim yo As New RichTextBoxPrintCtrl.RichTextBoxPrintCtrl
+        Dim rtb As New RichTextBoxPrintCtrl.RichTextBoxPrintCtrl
         Dim tab1 As New TabPage
         ' MobiText.A is a running counter used for tab names; with A at 2, the new tab is titled
         ' "Page 3".
@@ -11,18 +11,18 @@ Public Class startscreen
         tab1.Text = "Page " & MobiText.A
         tab1.BackColor = Color.Black
         ' Tab and editor point at each other through Tag, so either can be reached from the other.
-        yo.Tag = tab1
-        tab1.Tag = yo
+        rtb.Tag = tab1
+        tab1.Tag = rtb
         MobiText.TabControl1.TabPages.Add(tab1)
         ' The editor must be the tab's first control, because the remove and new-document tiles
         ' read it back as SelectedTab.Controls(0) and cast it to RichTextBoxPrintCtrl.
-        tab1.Controls.Add(yo)
-        yo.Dock = DockStyle.Fill
-        yo.ScrollBars = RichTextBoxScrollBars.ForcedVertical
-        yo.Font = New System.Drawing.Font("Times New Roman", 12, FontStyle.Regular)
-        yo.HideSelection = False
-        yo.EnableAutoDragDrop = True
-        yo.ContextMenuStrip = MobiText.ContextMenuStrip1
+        tab1.Controls.Add(rtb)
+        rtb.Dock = DockStyle.Fill
+        rtb.ScrollBars = RichTextBoxScrollBars.ForcedVertical
+        rtb.Font = New System.Drawing.Font("Times New Roman", 12, FontStyle.Regular)
+        rtb.HideSelection = False
+        rtb.EnableAutoDragDrop = True
+        rtb.ContextMenuStrip = MobiText.ContextMenuStrip1
 
     End Sub
 
@@ -47,10 +47,7 @@ Public Class startscreen
                 End If
             End If
         Else
-            Dim res = MessageBox.Show("There is only one tab!", "MobiText", MessageBoxButtons.OK, MessageBoxIcon.Hand)
-            If (res = Windows.Forms.DialogResult.OK) Then
-                Exit Sub
-            End If
+            MessageBox.Show("There is only one tab!", "MobiText", MessageBoxButtons.OK, MessageBoxIcon.Hand)
         End If
 
     End Sub
@@ -232,7 +229,7 @@ Public Class startscreen
                 Catch ex3 As Exception
                     Try
                         Process.Start("iexplore.exe", "http://www.evlavio.example/")
-                    Catch ex5 As Exception
+                    Catch ex4 As Exception
                         MsgBox("Error. Cannot open. Don't you have a Web Browser? If not, please download one!")
                     End Try
                 End Try
@@ -247,7 +244,7 @@ Public Class startscreen
 
     End Sub
 
-    Private Sub MetroTileItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MetroTileItem11.Click
+    Private Sub MetroTileItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MetroTileItem11.Click
         ' Same fallback chain as the website tile, for the donation page.
         Try
             Process.Start("chrome.exe", "http://www.evlavio.example/donate.html")
@@ -260,7 +257,7 @@ Public Class startscreen
                 Catch ex3 As Exception
                     Try
                         Process.Start("iexplore.exe", "http://www.evlavio.example/donate.html")
-                    Catch ex5 As Exception
+                    Catch ex4 As Exception
                         MsgBox("Error. Cannot open. Don't you have a Web Browser? If not, please download one!")
                     End Try
                 End Try
@@ -269,7 +266,7 @@ Public Class startscreen
         End Try
     End Sub
 
-    Private Sub MetroTileItem9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MetroTileItem9.Click
+    Private Sub MetroTileItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MetroTileItem9.Click
         MobiText.Show()
         Me.Close()
     End Sub

@@ -1,7 +1,7 @@
 Imports DevComponents.DotNetBar
 Public Class StartOpen
     Inherits Office2007Form
-    Public [int] As Long = 0
+    Public tabsOpened As Long = 0
     Private Sub MetroTileItem2_Click(sender As Object, e As EventArgs) Handles MetroTileItem2.Click
         Try
             Dim dialog As New OpenFileDialog()
@@ -26,11 +26,11 @@ Public Class StartOpen
                 tabPage.Controls.Add(rtb)
                 ' Counts tabs added by this dialog instance. It is raised before the file is read,
                 ' so it includes tabs whose load fails.
-                [int] += 1
+                tabsOpened += 1
                 rtb.Dock = DockStyle.Fill
-                Dim fielxt As String = System.IO.Path.GetExtension(dialog.FileName)
-                fielxt = fielxt.ToUpper
-                Select Case fielxt
+                Dim extension As String = System.IO.Path.GetExtension(dialog.FileName)
+                extension = extension.ToUpper
+                Select Case extension
 
                     Case ".TXT"
                         rtb.LoadFile(dialog.FileName, RichTextBoxStreamType.PlainText)
@@ -84,7 +84,7 @@ Public Class StartOpen
                 MobiText.TabControl1.TabPages.Add(tabPage)
                 tabPage.Text = dialog.SafeFileName
                 tabPage.Controls.Add(rtb)
-                [int] += 1
+                tabsOpened += 1
                 rtb.Dock = DockStyle.Fill
                 ' The stream is read as RTF whatever the extension, so an .mtxt file that is not
                 ' RTF makes this throw. The tab is then left empty, the error is shown and the
@@ -100,7 +100,7 @@ Public Class StartOpen
         End Try
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub StartOpen_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' A theme name not listed here keeps the Metro style set in the designer.
         If My.Settings.Theme = "Black" Then
             Try

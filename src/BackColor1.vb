@@ -9,7 +9,7 @@ Public Class BackColor1
     ''' The colour is applied before Close, so if the cast throws, the picker stays open and the
     ''' text is left unchanged.
     ''' </summary>
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Assumes a tab is selected and that its first control is a RichTextBox; every handler
         ' below relies on the same rule. With no text selected, the colour applies to text typed
         ' next at the caret.

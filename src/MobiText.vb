@@ -6,7 +6,7 @@ Public Class MobiText
     ''' <summary>
     ''' The number of the last "Page N" tab; the start screen's "Add a Tab" raises it.
     ''' </summary>
-    Public A As Integer = 1
+    Public LastPageNumber As Integer = 1
     ''' <summary>
     ''' Index of the first character that the next printed page starts with.
     ''' </summary>

@@ -5,10 +5,10 @@ Public Class startscreen
     Private Sub MetroTileItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MetroTileItem3.Click
         Dim rtb As New RichTextBoxPrintCtrl.RichTextBoxPrintCtrl
         Dim tab1 As New TabPage
-        ' MobiText.A is a running counter used for tab names; with A at 2, the new tab is titled
-        ' "Page 3".
-        MobiText.A = MobiText.A + 1
-        tab1.Text = "Page " & MobiText.A
+        ' MobiText.LastPageNumber is a running counter used for tab names; with LastPageNumber at 2,
+        ' the new tab is titled "Page 3".
+        MobiText.LastPageNumber = MobiText.LastPageNumber + 1
+        tab1.Text = "Page " & MobiText.LastPageNumber
         tab1.BackColor = Color.Black
         ' Tab and editor point at each other through Tag, so either can be reached from the other.
         rtb.Tag = tab1

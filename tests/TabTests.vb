@@ -5,7 +5,7 @@ Public Class TabTests
     Public Sub AddATabAddsTheNextPage()
         OnUI(Sub()
                  OneEmptyTab()
-                 Dim last = Forms.MobiText.A
+                 Dim last = Forms.MobiText.LastPageNumber
                  Click(Forms.startscreen, "Add a Tab")
                  Click(Forms.startscreen, "Add a Tab")
                  Dim tabs = Forms.MobiText.TabControl1.TabPages
